@@ -27,7 +27,7 @@ Public Class frmAbout
     ''' close the form.
     ''' </summary>
     Private Sub frmAbout_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Click, Label2.Click, Label1.Click, Label3.Click, Label4.Click, Label5.Click, Label6.Click, Label7.Click
-        Me.Dispose()
+        Me.Close()
     End Sub
 
     Private Sub lblWebsite_Click(ByVal sender As Object, ByVal e As EventArgs) Handles lblWebsite.Click

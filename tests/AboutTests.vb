@@ -10,10 +10,18 @@ Public Class AboutTests
         Raise(form, "OnKeyDown", New KeyEventArgs(Keys.Escape))
         Assert.True(PumpUntilClosed(form, 1))
 
-        form = New frmAbout
-        form.Show()
-        Raise(form.Label1, "OnClick", EventArgs.Empty)
-        Assert.True(PumpUntilClosed(form, 1))
+        ' Opened from the main window as the program does; a label click must hand the window back.
+        UseSettingsFile(DelayJson(10))
+        Dim main As New frmMain
+        main.Show()
+        Dim clicker As New Timer With {.Interval = 200, .Enabled = True}
+        AddHandler clicker.Tick, Sub()
+                                     clicker.Enabled = False
+                                     Raise(Application.OpenForms.OfType(Of frmAbout).Single().Label1, "OnClick", EventArgs.Empty)
+                                 End Sub
+        main.btnAbout.PerformClick()
+        main.btnLockNow.PerformClick()
+        Assert.True(PumpUntilClosed(main, 1))
     End Sub
 
     <Fact>
