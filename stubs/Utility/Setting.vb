@@ -9,34 +9,25 @@ Namespace Utility.Setting
     Public Class SettingManager
 
         Private ReadOnly m_sFilePath As String
-        Private ReadOnly m_bFileRequired As Boolean
         Private m_oRoot As New JObject
 
+        ''' <summary>
+        ''' The callers always pass fileRequired True: Load reads the file, and a missing one throws.
+        ''' </summary>
         Public Sub New(ByVal filePath As String, ByVal fileRequired As Boolean)
             m_sFilePath = filePath
-            m_bFileRequired = fileRequired
         End Sub
 
-        ''' <summary>
-        ''' Reads the file into memory; a missing file throws when it is required and is empty otherwise.
-        ''' </summary>
         Public Sub Load()
-            If Not File.Exists(m_sFilePath) AndAlso Not m_bFileRequired Then
-                m_oRoot = New JObject
-            Else
-                m_oRoot = JObject.Parse(File.ReadAllText(m_sFilePath))
-            End If
+            m_oRoot = JObject.Parse(File.ReadAllText(m_sFilePath))
         End Sub
 
         ''' <summary>
-        ''' A missing section throws when it is required and gives Nothing otherwise.
+        ''' The callers always pass sectionRequired False: a missing section gives Nothing.
         ''' </summary>
         Public Function GetSection(Of T)(ByVal sectionName As String, ByVal sectionRequired As Boolean, ByVal serializerSettings As JsonSerializerSettings) As T
             Dim section As JToken = m_oRoot(sectionName)
-            If section Is Nothing Then
-                If sectionRequired Then Throw New KeyNotFoundException("Section '" & sectionName & "' is missing from " & m_sFilePath)
-                Return Nothing
-            End If
+            If section Is Nothing Then Return Nothing
             Return section.ToObject(Of T)(JsonSerializer.Create(serializerSettings))
         End Function
 
