@@ -227,7 +227,7 @@ Module Variables
 
     Public habitat As SectionOne
 
-    Public Declare Function LockWorkStation Lib "user32" Alias "LockWorkStation" () As Long
+    Public Declare Function LockWorkStation Lib "user32" Alias "LockWorkStation" () As Integer
 
     Public SHOW_GUI As Boolean = True
     ''' <summary>
