@@ -41,7 +41,7 @@ Module CodeModule
             Call settingManager.Load()
 
             ' Extract the settings into our variable
-            habitat = settingManager.GetSection(Of SectionOne)(SETTING_SECTION_ONE, False, Nothing)
+            APP_SETTINGS = settingManager.GetSection(Of SectionOne)(SETTING_SECTION_ONE, False, Nothing)
 
             Status.Success = True
         Catch ex As Exception
@@ -64,7 +64,7 @@ Module CodeModule
             Call settingManager.Load()
 
             ' Set the settings in memory from our structure
-            Call settingManager.SetSection(Of SectionOne)(habitat, SETTING_SECTION_ONE, Nothing)
+            Call settingManager.SetSection(Of SectionOne)(APP_SETTINGS, SETTING_SECTION_ONE, Nothing)
 
             ' Save the settings from memory
             Call settingManager.Save(True)
@@ -225,7 +225,7 @@ Module Variables
 
     Public Const EMAIL_ADDRESS As String = "contact@mail.example"
 
-    Public habitat As SectionOne
+    Public APP_SETTINGS As SectionOne
 
     Public Declare Function LockWorkStation Lib "user32" Alias "LockWorkStation" () As Integer
 

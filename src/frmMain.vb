@@ -15,8 +15,8 @@ Public Class frmMain
             Me.Text = GetPackageID()
 
             '   Setup form for lockdown
-            lblTime.Text = habitat.General.LockdownDelay.ToString
-            m_iCountdownToLockValue = habitat.General.LockdownDelay
+            lblTime.Text = APP_SETTINGS.General.LockdownDelay.ToString
+            m_iCountdownToLockValue = APP_SETTINGS.General.LockdownDelay
 
             '   Start Countdown
             tmrCountdown.Enabled = True

@@ -11,7 +11,7 @@ Public Class frmSettings
         Try
             Me.m_bFormLoading = True
 
-            With Variables.habitat.General
+            With Variables.APP_SETTINGS.General
                 ' Values outside the designer's 3 to 120 range throw here, so an out-of-range
                 ' stored delay shows the error and the box keeps 3.
                 Me.nudLockDelay.Value = .LockdownDelay
@@ -27,7 +27,7 @@ Public Class frmSettings
         Try
             ' The shared setting changes before saving and keeps the new value even if the save
             ' fails.
-            Variables.habitat.General.LockdownDelay = NumberMethods.CInteger(Me.nudLockDelay.Value)
+            Variables.APP_SETTINGS.General.LockdownDelay = NumberMethods.CInteger(Me.nudLockDelay.Value)
 
             Dim results As ReturnStructure = SaveJsonSettings()
 

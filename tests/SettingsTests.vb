@@ -11,10 +11,10 @@ Public Class SettingsTests
         form.nudLockDelay.Value = 7
         form.btnSave.PerformClick()
         Assert.True(PumpUntilClosed(form, 1))
-        Assert.Equal(7, habitat.General.LockdownDelay)
-        habitat = Nothing
+        Assert.Equal(7, APP_SETTINGS.General.LockdownDelay)
+        APP_SETTINGS = Nothing
         Assert.True(LoadSettings().Success)
-        Assert.Equal(7, habitat.General.LockdownDelay)
+        Assert.Equal(7, APP_SETTINGS.General.LockdownDelay)
 
         form = New frmSettings
         form.Show()
@@ -22,15 +22,15 @@ Public Class SettingsTests
         form.btnClose.PerformClick()
         Assert.True(PumpUntilClosed(form, 1))
         Assert.True(LoadSettings().Success)
-        Assert.Equal(7, habitat.General.LockdownDelay)
+        Assert.Equal(7, APP_SETTINGS.General.LockdownDelay)
     End Sub
 
     <Fact>
     Sub StoredDelayIsClampedToThreeThroughOneHundredTwenty()
         UseSettingsFile(DelayJson(500))
-        Assert.Equal(120, habitat.General.LockdownDelay)
+        Assert.Equal(120, APP_SETTINGS.General.LockdownDelay)
         UseSettingsFile(DelayJson(0))
-        Assert.Equal(3, habitat.General.LockdownDelay)
+        Assert.Equal(3, APP_SETTINGS.General.LockdownDelay)
     End Sub
 
     <Fact>
